@@ -77,9 +77,9 @@ Partial Class SplashScreen1
         Me.Version.ForeColor = System.Drawing.SystemColors.Highlight
         Me.Version.Location = New System.Drawing.Point(418, 99)
         Me.Version.Name = "Version"
-        Me.Version.Size = New System.Drawing.Size(241, 20)
+        Me.Version.Size = New System.Drawing.Size(241, 21)
         Me.Version.TabIndex = 1
-        Me.Version.Text = "Version 1.0"
+        Me.Version.Text = "Version {0}.{1}"
         '
         'Copyright
         '
